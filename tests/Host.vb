@@ -84,3 +84,23 @@ Friend Module Host
     End Function
 
 End Module
+
+''' <summary>
+''' Each test starts with no recorded matches, and fails on any exception that the form raised.
+''' </summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Public Sub New()
+        IO.File.Delete(PluginSettingFile)
+        Errors.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray
+            form.Close()
+        Next
+        Assert.Empty(Errors)
+    End Sub
+
+End Class

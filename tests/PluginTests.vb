@@ -1,22 +1,10 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The plug-in as the host opens it: each test starts with no recorded matches.
+''' The plug-in's jobs as the host opens it: matching, writing quantities, recording and restoring.
 ''' </summary>
 Public Class PluginTests
-    Implements IDisposable
-
-    Public Sub New()
-        IO.File.Delete(PluginSettingFile)
-        Errors.Clear()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form).ToArray
-            form.Close()
-        Next
-        Assert.Empty(Errors)
-    End Sub
+    Inherits FormTest
 
     <Fact>
     Public Sub OpensTitledWithPluginName()
