@@ -216,6 +216,7 @@ Partial Public Class frmPlugin
         CalcTokushuSagyoin()
         CalcTobi()
         CalcFutsuSagyoin()
+        CalcSoftConcrete()
 
         CalcPressDrawingMachine()
         CalcReverseCirculation()

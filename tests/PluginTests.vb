@@ -88,4 +88,16 @@ Public Class PluginTests
         Assert.Equal(0.4012D, Suryo(form, "クローラクレーン運転", 1))
     End Sub
 
+    <Fact>
+    Public Sub TheConcreteItemGetsQTimesSekisanSuryo()
+        Dim form As frmPlugin = Open()
+        form.SekisanSuryo = 2
+        ClickNext(form, 3)
+        TypeInto(form.numD, "1500")
+        TypeInto(form.numL, "25")
+        ClickNext(form, 1)
+        ' Q = π / 4 × 1.5² × 25 × (1 + 0.12) ≈ 49.48 a pile.
+        Assert.Equal(98.96D, Math.Round(Suryo(form, "生コンクリート"), 2))
+    End Sub
+
 End Class
