@@ -276,11 +276,11 @@ Partial Public Class frmPlugin
         drs = DstReverseCirculation1.d1.Select("L1 >= " & cmbLength.SelectedValue, "L1 ASC")
         If drs.Length > 0 Then
             Select Case numD.Value
-                Case Is > 1700
+                Case Is >= 1700
                     numd1.Value = drs(0)("D1700")
-                Case Is > 1400
+                Case Is >= 1400
                     numd1.Value = drs(0)("D1400")
-                Case Is > 1100
+                Case Is >= 1100
                     numd1.Value = drs(0)("D1100")
                 Case Else
                     numd1.Value = drs(0)("D800")

@@ -38,6 +38,9 @@ Public Class WizardTests
         form.cmbLength.SelectedIndex = 2
         TypeInto(form.numD, "1500")
         Assert.Equal(1.27D, form.numd1.Value)
+        ' A diameter at a column's lower bound takes that column.
+        TypeInto(form.numD, "1400")
+        Assert.Equal(1.27D, form.numd1.Value)
         form.cmbLength.SelectedIndex = -1
         Assert.Equal(1D, form.numd1.Value)
     End Sub
