@@ -134,10 +134,10 @@ Partial Public Class frmPlugin
                 tabStep.SelectedTab = tabCalc
 
             Case tabCalc.Name
-                tabStep.SelectedTab = tabShowGeid
+                tabStep.SelectedTab = tabShowGrid
 
             ' This is the last step, so Next does not move.
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
                 'Do nothing
 
         End Select
@@ -186,7 +186,7 @@ Partial Public Class frmPlugin
                 btnBack.Enabled = True
                 btnNext.Enabled = True
 
-            Case tabShowGeid.Name
+            Case tabShowGrid.Name
                 lblStep5.ForeColor = System.Drawing.SystemColors.ControlText
                 btnOK.Enabled = True
                 btnBack.Enabled = True

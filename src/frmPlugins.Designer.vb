@@ -72,7 +72,7 @@ Partial Class frmPlugin
         cmbConstructionMethod = New DaikaHyoCalcPlugin.ucComboBox
         Label19 = New System.Windows.Forms.Label
         Label4 = New System.Windows.Forms.Label
-        tabShowGeid = New Janus.Windows.UI.Tab.UITabPage
+        tabShowGrid = New Janus.Windows.UI.Tab.UITabPage
         UcGroupBox16 = New DaikaHyoCalcPlugin.ucGroupBox
         grdSekoLineItem = New DaikaHyoCalcPlugin.ucGridEx
         UiTabPage2 = New Janus.Windows.UI.Tab.UITabPage
@@ -126,7 +126,7 @@ Partial Class frmPlugin
         UcGroupBox3.SuspendLayout()
         CType(UcGroupBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         UcGroupBox2.SuspendLayout()
-        tabShowGeid.SuspendLayout()
+        tabShowGrid.SuspendLayout()
         CType(UcGroupBox16, System.ComponentModel.ISupportInitialize).BeginInit()
         UcGroupBox16.SuspendLayout()
         CType(grdSekoLineItem, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -168,7 +168,7 @@ Partial Class frmPlugin
         tabStep.Office2007ColorScheme = Janus.Windows.UI.Office2007ColorScheme.Blue
         tabStep.Size = New System.Drawing.Size(551, 409)
         tabStep.TabIndex = 0
-        tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGeid, Me.UiTabPage2})
+        tabStep.TabPages.AddRange(New Janus.Windows.UI.Tab.UITabPage() {Me.tabJinkenhi, Me.tabZairyohi, Me.tabUntentanka, Me.tabCalc, Me.tabShowGrid, Me.UiTabPage2})
         tabStep.VisualStyle = Janus.Windows.UI.Tab.TabVisualStyle.OneNote2007
         '
         'tabJinkenhi
@@ -1057,13 +1057,13 @@ Partial Class frmPlugin
         Label4.TabIndex = 0
         Label4.Text = "工法"
         '
-        'tabShowGeid
+        'tabShowGrid
         '
-        tabShowGeid.Controls.Add(UcGroupBox16)
-        tabShowGeid.Location = New System.Drawing.Point(1, 20)
-        tabShowGeid.Name = "tabShowGeid"
-        tabShowGeid.Size = New System.Drawing.Size(524, 384)
-        tabShowGeid.Text = "数量反映"
+        tabShowGrid.Controls.Add(UcGroupBox16)
+        tabShowGrid.Location = New System.Drawing.Point(1, 20)
+        tabShowGrid.Name = "tabShowGrid"
+        tabShowGrid.Size = New System.Drawing.Size(524, 384)
+        tabShowGrid.Text = "数量反映"
         '
         'UcGroupBox16
         '
@@ -1478,7 +1478,7 @@ Partial Class frmPlugin
         CType(UcGroupBox2, System.ComponentModel.ISupportInitialize).EndInit()
         UcGroupBox2.ResumeLayout(False)
         UcGroupBox2.PerformLayout()
-        tabShowGeid.ResumeLayout(False)
+        tabShowGrid.ResumeLayout(False)
         CType(UcGroupBox16, System.ComponentModel.ISupportInitialize).EndInit()
         UcGroupBox16.ResumeLayout(False)
         CType(grdSekoLineItem, System.ComponentModel.ISupportInitialize).EndInit()
