@@ -357,7 +357,7 @@ Partial Public Class frmPlugin
         ' The quantity is γ × d1 × P1 × SekisanSuryo, narrowed to Single. With γ = 1.7, d1 =
         ' 1.27, P1 = 1 and SekisanSuryo = 10, it gives 21.59. The line item is found by the
         ' combo's text.
-        DaikaHyoCalcPlugin.modPluginFunction.UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, CSng(numGamma.Value * numd1.Value * P1 * SekisanSuryo / 1))
+        DaikaHyoCalcPlugin.modPluginFunction.UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSewayaku.Text, CSng(numGamma.Value * numd1.Value * P1 * SekisanSuryo / StdSuryo))
     End Sub
 
 End Class

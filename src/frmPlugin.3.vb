@@ -16,7 +16,7 @@ Partial Public Class frmPlugin
             Case Else
                 MultiplyingFactor = 1
         End Select
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, (numGamma.Value * numd1.Value * MultiplyingFactor * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTokushuSagyoin.Text, (numGamma.Value * numd1.Value * MultiplyingFactor * SekisanSuryo) / StdSuryo)
     End Sub
     ''' <summary>
     ''' Both branches give 2, so the result does not depend on the construction method.
@@ -29,7 +29,7 @@ Partial Public Class frmPlugin
             Case Else
                 MultiplyingFactor = 2
         End Select
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTobi.Text, (numGamma.Value * numd1.Value * MultiplyingFactor * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbTobi.Text, (numGamma.Value * numd1.Value * MultiplyingFactor * SekisanSuryo) / StdSuryo)
     End Sub
     ''' <summary>
     ''' Only method "A" doubles the labour count; any other method gives 1. Example: γ=0.5, d1=2,
@@ -43,7 +43,7 @@ Partial Public Class frmPlugin
             Case Else
                 MultiplyingFactor = 1
         End Select
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, (numGamma.Value * numd1.Value * MultiplyingFactor * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbFutsuSagyoin.Text, (numGamma.Value * numd1.Value * MultiplyingFactor * SekisanSuryo) / StdSuryo)
     End Sub
 
 #End Region
@@ -51,7 +51,7 @@ Partial Public Class frmPlugin
 #Region "杭"
 
     Private Sub CalcSoftConcrete()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSoftConcrete.Text, numQ.Value * SekisanSuryo / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbSoftConcrete.Text, numQ.Value * SekisanSuryo / StdSuryo)
     End Sub
 
 #End Region
@@ -62,13 +62,13 @@ Partial Public Class frmPlugin
     ''' Example: γ=0.5, d1=2, SekisanSuryo=3 gives 1.51×0.5×2×3=4.53.
     ''' </summary>
     Private Sub CalcPressDrawingMachine()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbPressDrawingMachine.Text, (1.51 * numGamma.Value * numd1.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbPressDrawingMachine.Text, (1.51 * numGamma.Value * numd1.Value * SekisanSuryo) / StdSuryo)
     End Sub
     ''' <summary>
     ''' Same as CalcPressDrawingMachine but also scaled by δ, so δ=0 zeroes this line item.
     ''' </summary>
     Private Sub CalcReverseCirculation()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbReverseCirculation.Text, (1.51 * numGamma.Value * numDelta.Value * numd1.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbReverseCirculation.Text, (1.51 * numGamma.Value * numDelta.Value * numd1.Value * SekisanSuryo) / StdSuryo)
     End Sub
     ''' <summary>
     ''' Both crane quantities go to the same item name; only the trailing argument differs (0 here,
@@ -76,13 +76,13 @@ Partial Public Class frmPlugin
     ''' stay apart.
     ''' </summary>
     Private Sub CalcCrawlerCrane1()
-        UpDateSekoLineItemSelectRow(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerCrane.Text, (numGamma.Value * numEpsilon1.Value * numd1.Value * SekisanSuryo) / 1, 0)
+        UpDateSekoLineItemSelectRow(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerCrane.Text, (numGamma.Value * numEpsilon1.Value * numd1.Value * SekisanSuryo) / StdSuryo, 0)
     End Sub
     Private Sub CalcCrawlerCrane2()
-        UpDateSekoLineItemSelectRow(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerCrane.Text, (numGamma.Value * numEpsilon2.Value * numd1.Value * SekisanSuryo) / 1, 1)
+        UpDateSekoLineItemSelectRow(SekoLineItemEditTable, grdSekoLineItem, cmbCrawlerCrane.Text, (numGamma.Value * numEpsilon2.Value * numd1.Value * SekisanSuryo) / StdSuryo, 1)
     End Sub
     Private Sub CalcBackhoe()
-        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbBackhoe.Text, (1.09 * numGamma.Value * numDelta.Value * numd1.Value * SekisanSuryo) / 1)
+        UpDateSekoLineItem(SekoLineItemEditTable, grdSekoLineItem, cmbBackhoe.Text, (1.09 * numGamma.Value * numDelta.Value * numd1.Value * SekisanSuryo) / StdSuryo)
     End Sub
 
 #End Region

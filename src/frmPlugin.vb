@@ -46,8 +46,7 @@ Partial Public Class frmPlugin
     ''' </summary>
     Private SettingValueRow() As DataRow
     ''' <summary>
-    ''' This is a Private Const, so it is fixed at compile time and the same for every instance of
-    ''' the form.
+    ''' Every line-item quantity is divided by this standard quantity.
     ''' </summary>
     Private Const StdSuryo As Integer = 1
 
